@@ -94,6 +94,9 @@ Public Class frmMain
             'and String into the Label controls
             lblDoubleOutput.Text = Convert.ToString(fraction1.DoubleRational())
             lblStringOutput.Text = fraction1.StringRational()
+            lblDouble.Text = "Double representing Rational 1"
+            lblString.Text = "String representing Rational 1"
+            view = 2
 
         Catch ex As FormatException
             'Exceptions and error messages are written here

@@ -30,6 +30,10 @@ Public Class FrmMainTests
     <Fact>
     Public Sub SwitchCyclesThroughAllSixFractions()
         Using form As frmMain = Calculated("1", "2", "1", "4")
+            ' A new Calculate after a Switch shows Rational 1 under its own headings and restarts the cycle.
+            form.cmdSwitch.PerformClick()
+            form.cmdCalculate.PerformClick()
+            Assert.Equal("Double representing Rational 1|String representing Rational 1", form.lblDouble.Text & "|" & form.lblString.Text)
             Dim seen As New List(Of String)
             For i As Integer = 1 To 6
                 form.cmdSwitch.PerformClick()
