@@ -30,9 +30,8 @@ End Sub
 'may have negative values passed in by the user. Note, the denominator
 'cannot be zero!
 Private Sub Reduce(ByRef myRational As Rational)
-Dim i As Integer
 Dim lowval As Integer
-Dim hightval As Integer
+Dim highval As Integer
 Dim sign As Integer
 
 ' Two negative parts multiply back to +1, so -6/-4 ends as 3/2. Afterwards only the numerator
@@ -55,9 +54,9 @@ denominator = Math.Abs(denominator)
 
 'determine which value is higher
 If numerator > denominator Then
-   hightval = numerator
+   highval = numerator
 Else
-   hightval = denominator
+   highval = denominator
 End If
 
 'now find the highest factor that can reduce the fraction, then reduce it
@@ -72,11 +71,11 @@ End If
 'the highest factor that we can divide by and reduce the fraction. First
 'lowval is initialized that might represent the highest possible. It is
 'decremented by one, on down
-If hightval > 0 Then 'finding the highest denominator
+If highval > 0 Then 'finding the highest denominator
 ' Counting down from the larger term means the first common divisor found is the greatest. For 6/4
 ' the loop tries 6, 5, 4 and 3, then stops at 2, giving 3/2. A zero numerator stops at the
 ' denominator, so 0/5 becomes 0/1.
-For lowval = hightval To 1 Step -1 'now find the highest factor that can reduce the fraction
+For lowval = highval To 1 Step -1 'now find the highest factor that can reduce the fraction
    If numerator Mod lowval = 0 And denominator Mod lowval = 0 Then
       Exit For
    End If
