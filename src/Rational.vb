@@ -89,7 +89,6 @@ Try
    numerator = numerator \ lowval
    denominator = denominator \ lowval
 Catch e As System.DivideByZeroException
-   Dim dze As DivideByZeroException = e 'not really needed, just for ease of reading
    ' Only 0/0 gets here. Both parts are zero, so the loop is skipped and lowval keeps its default
    ' of 0.
    Throw New Exception("Divide by Zero Error in" & ControlChars.CrLf & "class Rational method Reduce(Rational)" & ControlChars.CrLf & "numerator = " & numerator & "  denominator = " & denominator)
@@ -133,13 +132,9 @@ End Function
 
 'This method converts the rational number into a double value
 Public Function DoubleRational() As Double
-Dim Value As Double
-
 Try
-   Value = (numerator) / (CDbl(denominator))
-   Return CDbl(Value)
+   Return numerator / denominator
 Catch e As System.DivideByZeroException
-   Dim dze As DivideByZeroException = e 'Not required, used for code clarity
    Throw New Exception("Divide by Zero Error in" & ControlChars.CrLf & "class Rational method DoubleRational()")
 End Try
 End Function
