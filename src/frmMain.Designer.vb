@@ -26,19 +26,19 @@ Partial Class frmMain
     Friend WithEvents lblDivDenom As System.Windows.Forms.Label
     Friend WithEvents lblDivNum As System.Windows.Forms.Label
     Friend WithEvents lblDiv As System.Windows.Forms.Label
-    Friend WithEvents label13 As System.Windows.Forms.Label
+    Friend WithEvents lblDivDash As System.Windows.Forms.Label
     Friend WithEvents lblMulDenom As System.Windows.Forms.Label
     Friend WithEvents lblMulNum As System.Windows.Forms.Label
     Friend WithEvents lblMul As System.Windows.Forms.Label
-    Friend WithEvents label9 As System.Windows.Forms.Label
+    Friend WithEvents lblMulDash As System.Windows.Forms.Label
     Friend WithEvents lblSubDenom As System.Windows.Forms.Label
     Friend WithEvents lblSubNum As System.Windows.Forms.Label
     Friend WithEvents lblSub As System.Windows.Forms.Label
-    Friend WithEvents label5 As System.Windows.Forms.Label
+    Friend WithEvents lblSubDash As System.Windows.Forms.Label
     Friend WithEvents lblAddDenom As System.Windows.Forms.Label
     Friend WithEvents lblAddNum As System.Windows.Forms.Label
     Friend WithEvents lblAdd As System.Windows.Forms.Label
-    Friend WithEvents label2 As System.Windows.Forms.Label
+    Friend WithEvents lblAddDash As System.Windows.Forms.Label
     Friend WithEvents lblRational2 As System.Windows.Forms.Label
     Friend WithEvents lblRational1 As System.Windows.Forms.Label
     Friend WithEvents lblDenominator As System.Windows.Forms.Label
@@ -60,19 +60,19 @@ Partial Class frmMain
         Me.lblDivDenom = New System.Windows.Forms.Label()
         Me.lblDivNum = New System.Windows.Forms.Label()
         Me.lblDiv = New System.Windows.Forms.Label()
-        Me.label13 = New System.Windows.Forms.Label()
+        Me.lblDivDash = New System.Windows.Forms.Label()
         Me.lblMulDenom = New System.Windows.Forms.Label()
         Me.lblMulNum = New System.Windows.Forms.Label()
         Me.lblMul = New System.Windows.Forms.Label()
-        Me.label9 = New System.Windows.Forms.Label()
+        Me.lblMulDash = New System.Windows.Forms.Label()
         Me.lblSubDenom = New System.Windows.Forms.Label()
         Me.lblSubNum = New System.Windows.Forms.Label()
         Me.lblSub = New System.Windows.Forms.Label()
-        Me.label5 = New System.Windows.Forms.Label()
+        Me.lblSubDash = New System.Windows.Forms.Label()
         Me.lblAddDenom = New System.Windows.Forms.Label()
         Me.lblAddNum = New System.Windows.Forms.Label()
         Me.lblAdd = New System.Windows.Forms.Label()
-        Me.label2 = New System.Windows.Forms.Label()
+        Me.lblAddDash = New System.Windows.Forms.Label()
         Me.lblRational2 = New System.Windows.Forms.Label()
         Me.lblRational1 = New System.Windows.Forms.Label()
         Me.lblDenominator = New System.Windows.Forms.Label()
@@ -166,14 +166,14 @@ Partial Class frmMain
         Me.lblDiv.Text = "/"
         Me.lblDiv.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'label13
+        'lblDivDash
         '
-        Me.label13.Location = New System.Drawing.Point(264, 176)
-        Me.label13.Name = "label13"
-        Me.label13.Size = New System.Drawing.Size(56, 16)
-        Me.label13.TabIndex = 70
-        Me.label13.Text = "---------------"
-        Me.label13.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblDivDash.Location = New System.Drawing.Point(264, 176)
+        Me.lblDivDash.Name = "lblDivDash"
+        Me.lblDivDash.Size = New System.Drawing.Size(56, 16)
+        Me.lblDivDash.TabIndex = 70
+        Me.lblDivDash.Text = "---------------"
+        Me.lblDivDash.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'lblMulDenom
         '
@@ -202,14 +202,14 @@ Partial Class frmMain
         Me.lblMul.Text = "*"
         Me.lblMul.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'label9
+        'lblMulDash
         '
-        Me.label9.Location = New System.Drawing.Point(184, 176)
-        Me.label9.Name = "label9"
-        Me.label9.Size = New System.Drawing.Size(56, 16)
-        Me.label9.TabIndex = 66
-        Me.label9.Text = "---------------"
-        Me.label9.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.lblMulDash.Location = New System.Drawing.Point(184, 176)
+        Me.lblMulDash.Name = "lblMulDash"
+        Me.lblMulDash.Size = New System.Drawing.Size(56, 16)
+        Me.lblMulDash.TabIndex = 66
+        Me.lblMulDash.Text = "---------------"
+        Me.lblMulDash.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'lblSubDenom
         '
@@ -238,14 +238,14 @@ Partial Class frmMain
         Me.lblSub.Text = "-"
         Me.lblSub.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'label5
+        'lblSubDash
         '
-        Me.label5.Location = New System.Drawing.Point(104, 176)
-        Me.label5.Name = "label5"
-        Me.label5.Size = New System.Drawing.Size(56, 16)
-        Me.label5.TabIndex = 62
-        Me.label5.Text = "---------------"
-        Me.label5.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.lblSubDash.Location = New System.Drawing.Point(104, 176)
+        Me.lblSubDash.Name = "lblSubDash"
+        Me.lblSubDash.Size = New System.Drawing.Size(56, 16)
+        Me.lblSubDash.TabIndex = 62
+        Me.lblSubDash.Text = "---------------"
+        Me.lblSubDash.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'lblAddDenom
         '
@@ -274,14 +274,14 @@ Partial Class frmMain
         Me.lblAdd.Text = "+"
         Me.lblAdd.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'label2
+        'lblAddDash
         '
-        Me.label2.Location = New System.Drawing.Point(24, 176)
-        Me.label2.Name = "label2"
-        Me.label2.Size = New System.Drawing.Size(56, 16)
-        Me.label2.TabIndex = 58
-        Me.label2.Text = "---------------"
-        Me.label2.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.lblAddDash.Location = New System.Drawing.Point(24, 176)
+        Me.lblAddDash.Name = "lblAddDash"
+        Me.lblAddDash.Size = New System.Drawing.Size(56, 16)
+        Me.lblAddDash.TabIndex = 58
+        Me.lblAddDash.Text = "---------------"
+        Me.lblAddDash.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'lblRational2
         '
@@ -394,19 +394,19 @@ Partial Class frmMain
         Me.Controls.Add(Me.lblDivDenom)
         Me.Controls.Add(Me.lblDivNum)
         Me.Controls.Add(Me.lblDiv)
-        Me.Controls.Add(Me.label13)
+        Me.Controls.Add(Me.lblDivDash)
         Me.Controls.Add(Me.lblMulDenom)
         Me.Controls.Add(Me.lblMulNum)
         Me.Controls.Add(Me.lblMul)
-        Me.Controls.Add(Me.label9)
+        Me.Controls.Add(Me.lblMulDash)
         Me.Controls.Add(Me.lblSubDenom)
         Me.Controls.Add(Me.lblSubNum)
         Me.Controls.Add(Me.lblSub)
-        Me.Controls.Add(Me.label5)
+        Me.Controls.Add(Me.lblSubDash)
         Me.Controls.Add(Me.lblAddDenom)
         Me.Controls.Add(Me.lblAddNum)
         Me.Controls.Add(Me.lblAdd)
-        Me.Controls.Add(Me.label2)
+        Me.Controls.Add(Me.lblAddDash)
         Me.Controls.Add(Me.lblRational2)
         Me.Controls.Add(Me.lblRational1)
         Me.Controls.Add(Me.lblDenominator)
