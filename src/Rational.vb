@@ -48,8 +48,8 @@ If Math.Abs(denominator) <> denominator Then
    sign = sign * -1 'Denominator negative, take note and fix
 End If
 'Perform sign fix/removal
-numerator = Math.Abs(numerator)
 ' If either part is Integer.MinValue, Math.Abs throws OverflowException before any reduction.
+numerator = Math.Abs(numerator)
 denominator = Math.Abs(denominator)
 
 'determine which value is higher

@@ -10,9 +10,9 @@ Public Class frmMain
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
-        fraction1 = New Rational()
         ' All six Rationals exist before the first click because cmdSwitch_Click can run before
         ' Calculate and reads them directly. Calculate updates them in place.
+        fraction1 = New Rational()
         fraction2 = New Rational()
 
         fractionAdd = New Rational()
@@ -105,7 +105,8 @@ Public Class frmMain
             MessageBox.Show("Divide by Zero Attempted.", "Divide by Zero Exception Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Catch ex As Exception
             ' This catches OverflowException from Integer.Parse when a value is outside the
-            ' Integer range, e.g. 3000000000.
+            ' Integer range, e.g. 3000000000, or from Rational's arithmetic, and the Exception
+            ' Rational raises for 0/0.
             MessageBox.Show(ex.Message, "Exception Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
